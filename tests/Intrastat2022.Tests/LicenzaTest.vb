@@ -1,6 +1,16 @@
 Imports RegistrazioneIntrastat2022
 
 Public Class LicenzaTest
+    Implements IDisposable
+
+    Private ReadOnly ConnessionePrima As String = GetSetting("Intrastat2022", "Costanti", "Connessione")
+
+    ' Leaves the settings as the test found them.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        DeleteSetting("Intrastat2022", "Costanti", "ServizioAttivazioni")
+        SaveSetting("Intrastat2022", "Costanti", "Connessione", ConnessionePrima)
+    End Sub
+
     Private Shared Function Verifica(Porta As Integer) As clsRegistrazioneInra2022
         SaveSetting("Intrastat2022", "Costanti", "ServizioAttivazioni", "http://localhost:" & Porta & "/ServizioAttivazioniIntra2022.asmx")
         Dim Registrazione As New clsRegistrazioneInra2022
