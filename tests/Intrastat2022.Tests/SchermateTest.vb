@@ -1,6 +1,10 @@
 Imports Intrastat2022
 
 Public Class SchermateTest
+    Private Shared Sub PremiF10(f As Form)
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {New KeyEventArgs(Keys.F10)})
+    End Sub
+
     <Fact>
     Public Sub Splash_MostraTitoloVersioneECopyright()
         Using f As New frmStart
@@ -47,13 +51,12 @@ Public Class SchermateTest
 
     <Fact>
     Public Sub About_F10_MostraENascondeIlCursoreDellaPriorita()
-        Dim OnKeyUp = GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         Using f As New frmAbout
             f.Show()
             Assert.False(f.sldPriorita.Visible)
-            OnKeyUp.Invoke(f, {New KeyEventArgs(Keys.F10)})
+            PremiF10(f)
             Assert.True(f.sldPriorita.Visible)
-            OnKeyUp.Invoke(f, {New KeyEventArgs(Keys.F10)})
+            PremiF10(f)
             Assert.False(f.sldPriorita.Visible)
         End Using
     End Sub
@@ -64,7 +67,7 @@ Public Class SchermateTest
         For Each Prova In {("SBAGLIATA", "9"), ("LIVEUPDATE", "4")}
             Using f As New frmAbout
                 f.Show()
-                GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {New KeyEventArgs(Keys.F10)})
+                PremiF10(f)
                 f.sldPriorita.Value = 4
                 Dim Chiusi = RispondiAiModali(Sub() f.cmdOK.PerformClick(), DialogResult.OK, Prova.Item1)
                 Assert.Equal(Prova.Item2, GetSetting("ZallaFenLiveUpdate", "Intrastat2022", "Priorità"))
@@ -86,7 +89,7 @@ Public Class SchermateTest
         Try
             Using f As New frmAbout
                 f.Show()
-                f.cmdInformazioni.PerformClick()
+                Assert.Empty(RispondiAiModali(Sub() f.cmdInformazioni.PerformClick(), DialogResult.Yes))
             End Using
             Dim Limite As Date = Now.AddSeconds(10)
             Do Until IO.File.Exists(Registro) OrElse Now > Limite
