@@ -71,15 +71,15 @@ Public Class frmAbout
         Copyright.Text = My.Application.Info.Copyright
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabelWWW.LinkClicked
+    Private Sub LinkLabelWWW_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabelWWW.LinkClicked
         ApriLink("https://www.programminord.example")
     End Sub
 
-    Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabelEmail.LinkClicked
+    Private Sub LinkLabelEmail_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabelEmail.LinkClicked
         ApriLink("mailto:info@programminord.example")
     End Sub
 
-    Private Sub PushButton1_Click(sender As Object, e As EventArgs) Handles cmdInformazioni.Click
+    Private Sub cmdInformazioni_Click(sender As Object, e As EventArgs) Handles cmdInformazioni.Click
         ApriLink("https://www.programminord.example")
     End Sub
 End Class
