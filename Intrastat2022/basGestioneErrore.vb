@@ -5,7 +5,6 @@ Module basGestioneErrore
         ' Stays "N" on every path except a non-"N" reply below, including when an exception is
         ' caught.
         GestioneERRORE = "N"
-        Dim PathAppoggio As String = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\ZallaFen\Intrastat2022\"
         Dim clsGestioneErr As clsZallaFenGestioneErrore
         Dim strChiave As String
         '******************************************************************************************

@@ -57,8 +57,7 @@ Public Class frmAbout
         ' only a missing or empty setting falls back to 10.
         Me.sldPriorita.Value = CInt(priorita)
         'Carico versione Testo
-        Dim APPNAME As String = My.Application.Info.Title
-        If APPNAME <> "" Then
+        If My.Application.Info.Title <> "" Then
             ApplicationTitle.Text = My.Application.Info.Title
         Else
             ApplicationTitle.Text = System.IO.Path.GetFileNameWithoutExtension(My.Application.Info.AssemblyName)
